@@ -1,0 +1,19 @@
+#!/bin/bash
+# Builds every project and runs every test under Mono and Xvfb; ends with "N passed, N failed".
+set -o pipefail
+cd "$(dirname "$0")"
+dotnet build Solution.sln -nologo -v quiet || exit 1
+runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
+passed=0 failed=0
+for dll in tests/CSharpTests/bin/Debug/net48/CSharpTests.dll tests/VBTests/bin/Debug/net48/VBTests.dll; do
+	[ -f "$dll" ] || continue
+	out=$(cd "$(dirname "$dll")" && xvfb-run -a -s "-screen 0 1024x768x24" mono "$runner" "$(basename "$dll")" -noshadow 2>&1)
+	echo "$out"
+	summary=$(echo "$out" | grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" | tail -1)
+	if [ -z "$summary" ]; then failed=$((failed + 1)); continue; fi
+	read total errors fails skipped <<< "$(echo "$summary" | grep -o "[0-9]*" | tr '\n' ' ')"
+	passed=$((passed + total - errors - fails - skipped))
+	failed=$((failed + errors + fails))
+done
+echo "$passed passed, $failed failed"
+[ "$failed" -eq 0 ]
