@@ -1,13 +1,20 @@
 #!/bin/bash
-# Builds every project and runs every test under Mono and Xvfb; ends with "N passed, N failed".
+# Builds every project and runs every test under Mono on an Xvfb display; ends with "N passed, N failed".
 set -o pipefail
 cd "$(dirname "$0")"
 dotnet build Solution.sln -nologo -v quiet || exit 1
 runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
+# A display of its own: Xvfb writes its number once it is ready.
+number=$(mktemp)
+Xvfb -displayfd 3 -screen 0 1024x768x24 -nolisten tcp 3>"$number" 2>/dev/null &
+xvfb=$!
+trap 'kill $xvfb; rm -f "$number"' EXIT
+while [ ! -s "$number" ]; do sleep 0.1; done
+export DISPLAY=:$(cat "$number")
 passed=0 failed=0
 for dll in tests/CSharpTests/bin/Debug/net48/CSharpTests.dll tests/VBTests/bin/Debug/net48/VBTests.dll; do
 	[ -f "$dll" ] || continue
-	out=$(cd "$(dirname "$dll")" && xvfb-run -a -s "-screen 0 1024x768x24" mono "$runner" "$(basename "$dll")" -noshadow 2>&1)
+	out=$(cd "$(dirname "$dll")" && mono "$runner" "$(basename "$dll")" -noshadow 2>&1)
 	echo "$out"
 	summary=$(echo "$out" | grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" | tail -1)
 	if [ -z "$summary" ]; then failed=$((failed + 1)); continue; fi

@@ -62,6 +62,7 @@ namespace SearchAnnoCS
 		private AxOUTSIDEXLib.Axoixctrl m_MainOIX;
 		private string strSampleFile;
 		private int[] nListMarks;
+		private bool bUseUnicode;
          
 		/// <summary>
 		/// Clean up any resources being used.
@@ -431,6 +432,7 @@ namespace SearchAnnoCS
 			this.EnableUnicodeToolStripMenuItem.Name = "EnableUnicodeToolStripMenuItem";
 			this.EnableUnicodeToolStripMenuItem.Size = new System.Drawing.Size(152, 22);
 			this.EnableUnicodeToolStripMenuItem.Text = "Enable Unicode";
+			this.EnableUnicodeToolStripMenuItem.Click += new System.EventHandler(this.OnEnableUnicode);
 			// 
 			// HelpToolStripMenuItem
 			// 
@@ -612,6 +614,17 @@ namespace SearchAnnoCS
 		{
 			OITUtilities.OITUtilAboutBox.OITUtilShowAboutBox("SearchAnnoCS", "SearchAnnoCS.NET",
 				"Sample application to demonstrate searching and Annotations using C#");
+		}
+
+		private void OnEnableUnicode(object sender, System.EventArgs e)
+		{
+			bUseUnicode = !bUseUnicode;
+
+			// Check the menu item if Unicode is on, and reload the current file if there is one.
+			EnableUnicodeToolStripMenuItem.Checked = bUseUnicode;
+			m_MainOIX.SystemUnicode = bUseUnicode ? 1 : 0;
+			if (m_MainOIX.FileInfoName != "")
+				m_MainOIX.ViewFile(false, m_MainOIX.FileInfoName);
 		}
 
 		private void OnEditFind(object sender, System.EventArgs e)

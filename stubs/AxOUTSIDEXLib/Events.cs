@@ -1,0 +1,61 @@
+// Stand-in: the argument classes and handler types of the viewer control's redirected I/O events,
+// with the fields the programs read and write.
+namespace AxOUTSIDEXLib
+{
+	public delegate void _Doixctrl_OpenEventHandler(object sender, _Doixctrl_OpenEvent e);
+	public delegate void _Doixctrl_GetInfoEventHandler(object sender, _Doixctrl_GetInfoEvent e);
+	public delegate void _Doixctrl_SeekEventHandler(object sender, _Doixctrl_SeekEvent e);
+	public delegate void _Doixctrl_TellEventHandler(object sender, _Doixctrl_TellEvent e);
+	public delegate void _Doixctrl_ReadEventHandler(object sender, _Doixctrl_ReadEvent e);
+	public delegate void _Doixctrl_CloseEventHandler(object sender, _Doixctrl_CloseEvent e);
+
+	public class _Doixctrl_OpenEvent
+	{
+		public object varData;
+		public int pResult;
+		public _Doixctrl_OpenEvent(object varData) { this.varData = varData; }
+	}
+
+	public class _Doixctrl_GetInfoEvent
+	{
+		public object varData;
+		public int infoId;
+		public object pInfo;
+		public int pResult;
+		public _Doixctrl_GetInfoEvent(object varData, int infoId) { this.varData = varData; this.infoId = infoId; }
+	}
+
+	public class _Doixctrl_SeekEvent
+	{
+		public object varData;
+		public short from;
+		public int offset;
+		public int pResult;
+		public _Doixctrl_SeekEvent(object varData, short from, int offset) { this.varData = varData; this.from = from; this.offset = offset; }
+	}
+
+	public class _Doixctrl_TellEvent
+	{
+		public object varData;
+		public int pOffset;
+		public int pResult;
+		public _Doixctrl_TellEvent(object varData) { this.varData = varData; }
+	}
+
+	public class _Doixctrl_ReadEvent
+	{
+		public object varData;
+		public object pData;
+		public int size;
+		public int pCount;
+		public int pResult;
+		public _Doixctrl_ReadEvent(object varData, int size) { this.varData = varData; this.size = size; }
+	}
+
+	public class _Doixctrl_CloseEvent
+	{
+		public object varData;
+		public int pResult;
+		public _Doixctrl_CloseEvent(object varData) { this.varData = varData; }
+	}
+}

@@ -1,0 +1,85 @@
+using System;
+using System.Reflection;
+using System.Windows.Forms;
+using AxOUTSIDEXLib;
+
+namespace CSharpTests
+{
+	/// <summary>
+	/// Reaches a program's form the way a user does: through its menu items and its viewer.
+	/// </summary>
+	public static class FormDriver
+	{
+		public static T Field<T>(object form, string name)
+		{
+			return (T)form.GetType().GetField(name, BindingFlags.Instance | BindingFlags.NonPublic | BindingFlags.Public).GetValue(form);
+		}
+
+		public static void Click(object form, string menuItem)
+		{
+			Field<ToolStripMenuItem>(form, menuItem).PerformClick();
+		}
+
+		public static Axoixctrl Viewer(object form)
+		{
+			return Field<Axoixctrl>(form, "m_MainOIX");
+		}
+
+		/// <summary>
+		/// The viewer's selection: its start and length.
+		/// </summary>
+		public static int[] Selection(object form)
+		{
+			return new int[] { Field<int>(Viewer(form), "nSelStart"), Field<int>(Viewer(form), "nSelLength") };
+		}
+
+		/// <summary>
+		/// Runs action, closing the first modal dialog that opens meanwhile with a button whose text is given.
+		/// </summary>
+		public static void WithDialog(Action action, string button, Action<Form> fill = null)
+		{
+			Timer timer = new Timer();
+			timer.Interval = 200;
+			timer.Tick += delegate
+			{
+				foreach (Form open in Application.OpenForms)
+				{
+					if (!open.Modal)
+						continue;
+					Button target = FindButton(open, button);
+					if (target == null)
+						continue;
+					timer.Stop();
+					if (fill != null)
+						fill(open);
+					target.PerformClick();
+					return;
+				}
+			};
+			timer.Start();
+			try
+			{
+				action();
+			}
+			finally
+			{
+				timer.Stop();
+				timer.Dispose();
+			}
+		}
+
+		private static Button FindButton(Control parent, string text)
+		{
+			foreach (Control child in parent.Controls)
+			{
+				Button button = child as Button;
+				if (button != null && button.Text.Replace("&", "") == text)
+					return button;
+				Button inner = FindButton(child, text);
+				if (inner != null)
+					return inner;
+			}
+			return null;
+		}
+	}
+}
