@@ -1,7 +1,11 @@
 using System;
+using System.Collections.Generic;
+using System.IO;
+using System.Linq;
 using System.Reflection;
 using System.Windows.Forms;
 using AxOUTSIDEXLib;
+using OITUtilities;
 
 namespace CSharpTests
 {
@@ -80,6 +84,38 @@ namespace CSharpTests
 					return inner;
 			}
 			return null;
+		}
+
+		/// <summary>
+		/// Where "the" stands in Annotate.doc, in any case (no match crosses a raw text block).
+		/// </summary>
+		public static List<int> Matches()
+		{
+			string text = File.ReadAllText(MiscUtils.GetAnnotateFilename()).ToLower();
+			List<int> found = new List<int>();
+			for (int at = text.IndexOf("the"); at >= 0; at = text.IndexOf("the", at + 3))
+				found.Add(at);
+			return found;
+		}
+
+		/// <summary>
+		/// Goes to the first annotation, then to the next until there is none; returns where each starts.
+		/// </summary>
+		public static List<int> Walk(Form form, string first, string next)
+		{
+			List<int> starts = new List<int>();
+			Click(form, first);
+			while (Selection(form)[1] == 3 && !starts.Contains(Selection(form)[0]))
+			{
+				starts.Add(Selection(form)[0]);
+				Click(form, next);
+			}
+			return starts;
+		}
+
+		public static List<int> Every(List<int> list, int style)
+		{
+			return list.Where((at, index) => index % 3 == style - 1).ToList();
 		}
 	}
 }
