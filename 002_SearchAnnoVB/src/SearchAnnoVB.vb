@@ -247,7 +247,7 @@ Partial Public Class SearchAnnoVB
     End Sub
 
     Private Sub OnNextItem(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-        Handles NextItemtoolStripMenuItem.Click
+        Handles NextItemtoolStripMenuItem.Click, nextToolStripMenuItem.Click
         m_MainOIX.GotoAnnotation(3, 1, ANNO_MASK_ANY)
     End Sub
 

@@ -16,7 +16,10 @@ namespace CSharpTests
 	{
 		public static T Field<T>(object form, string name)
 		{
-			return (T)form.GetType().GetField(name, BindingFlags.Instance | BindingFlags.NonPublic | BindingFlags.Public).GetValue(form);
+			// Visual Basic keeps a WithEvents field behind a property of the same name.
+			BindingFlags flags = BindingFlags.Instance | BindingFlags.NonPublic | BindingFlags.Public;
+			FieldInfo field = form.GetType().GetField(name, flags);
+			return (T)(field != null ? field.GetValue(form) : form.GetType().GetProperty(name, flags).GetValue(form));
 		}
 
 		public static void Click(object form, string menuItem)

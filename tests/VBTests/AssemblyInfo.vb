@@ -1,0 +1,2 @@
+' The forms share one Windows Forms driver.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
