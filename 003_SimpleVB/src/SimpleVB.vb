@@ -4,11 +4,11 @@ Imports OITUtilities
 ' A simple Windows Forms application that allows to view a file using the OUTSIDE In Viewer Technology
 Partial Public Class SimpleVB
 
-    Private bUseRedirectedIO As Boolean
-    Private bUseExtendedFI As Boolean
+    Private Shared bUseRedirectedIO As Boolean
+    Private Shared bUseExtendedFI As Boolean
 
     ' Standard Entry point
-    Public Sub Main()
+    Public Shared Sub Main()
         bUseRedirectedIO = False
         bUseExtendedFI = False
 

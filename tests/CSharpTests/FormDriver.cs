@@ -75,6 +75,22 @@ namespace CSharpTests
 			}
 		}
 
+		/// <summary>
+		/// Runs action, choosing path in the open dialog that it shows.
+		/// </summary>
+		public static void ChooseFile(Action action, string path)
+		{
+			WithDialog(action, "Open", dialog => FileNameBox(dialog).Text = path);
+		}
+
+		private static ComboBox FileNameBox(Control dialog)
+		{
+			foreach (Control child in dialog.Controls)
+				if (child.GetType() == typeof(ComboBox) && ((ComboBox)child).DropDownStyle == ComboBoxStyle.DropDown)
+					return (ComboBox)child;
+			return null;
+		}
+
 		private static Button FindButton(Control parent, string text)
 		{
 			foreach (Control child in parent.Controls)
