@@ -1,8 +1,0 @@
-using System.Windows.Forms;
-
-namespace BSUNAT_V1
-{
-	public partial class BSUNAT : Form
-	{
-	}
-}
