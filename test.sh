@@ -3,6 +3,7 @@
 set -o pipefail
 cd "$(dirname "$0")"
 dotnet build Solution.sln -nologo -v quiet || exit 1
+bash stubs/start.sh
 runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 # A display of its own: Xvfb writes its number once it is ready.
 number=$(mktemp)

@@ -22,6 +22,11 @@ namespace CSharpTests
 			return (T)(field != null ? field.GetValue(form) : form.GetType().GetProperty(name, flags).GetValue(form));
 		}
 
+		public static object Call(object target, string method, params object[] args)
+		{
+			return target.GetType().GetMethod(method, BindingFlags.Instance | BindingFlags.NonPublic | BindingFlags.Public).Invoke(target, args);
+		}
+
 		public static void Click(object form, string menuItem)
 		{
 			Field<ToolStripMenuItem>(form, menuItem).PerformClick();
