@@ -164,7 +164,6 @@ namespace BSUNAT_V1
         /// </summary>
         private clsMensajeSUNAT cs_fxMostrarDetalle(string texto)
         {
-            Mostrar_Formulario_Detalle_Mensaje = false;
             Dictionary<string, object> detalle = new JavaScriptSerializer().Deserialize<Dictionary<string, object>>(texto);
             clsMensajeSUNAT mensaje = new clsMensajeSUNAT();
             mensaje.codigo = Convert.ToString(detalle["codMensaje"]);
@@ -172,6 +171,7 @@ namespace BSUNAT_V1
             mensaje.asunto = Convert.ToString(detalle["desAsunto"]);
             mensaje.mensaje = Convert.ToString(detalle["msjMensaje"]);
             new DetalleMensaje(mensaje).Show();
+            Mostrar_Formulario_Detalle_Mensaje = false;
             return mensaje;
         }
     }
