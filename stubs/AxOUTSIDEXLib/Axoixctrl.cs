@@ -35,6 +35,7 @@ namespace AxOUTSIDEXLib
 		private readonly List<int> lineStarts = new List<int>();
 		private int nSelStart;
 		private int nSelLength;
+		private int nCharWidth = 1;
 		private string strText = "";
 		private readonly Dictionary<int, Color[]> styles = new Dictionary<int, Color[]>();
 		private readonly List<Annotation> annotations = new List<Annotation>();
@@ -413,8 +414,8 @@ namespace AxOUTSIDEXLib
 		/// </summary>
 		private void WrapText()
 		{
-			int charWidth = Math.Max(1, TextRenderer.MeasureText("MMMMMMMMMM", Font, Size.Empty, TextFormatFlags.NoPadding).Width / 10);
-			int columns = Math.Max(1, (ClientSize.Width - scroll.Width) / charWidth);
+			nCharWidth = Math.Max(1, TextRenderer.MeasureText("MMMMMMMMMM", Font, Size.Empty, TextFormatFlags.NoPadding).Width / 10);
+			int columns = Math.Max(1, (ClientSize.Width - scroll.Width) / nCharWidth);
 			lineStarts.Clear();
 			nSelStart = 0;
 			nSelLength = 0;
@@ -469,7 +470,6 @@ namespace AxOUTSIDEXLib
 		protected override void OnPaint(PaintEventArgs e)
 		{
 			base.OnPaint(e);
-			int charWidth = Math.Max(1, TextRenderer.MeasureText("MMMMMMMMMM", Font, Size.Empty, TextFormatFlags.NoPadding).Width / 10);
 			for (int line = scroll.Value; line < lineStarts.Count && line <= scroll.Value + scroll.LargeChange; line++)
 			{
 				int start = lineStarts[line];
@@ -479,9 +479,14 @@ namespace AxOUTSIDEXLib
 				{
 					Color[] colors = ColorsAt(run);
 					int stop = run + 1;
-					while (stop < end && ColorsAt(stop)[0] == colors[0] && ColorsAt(stop)[1] == colors[1])
+					while (stop < end)
+					{
+						Color[] next = ColorsAt(stop);
+						if (next[0] != colors[0] || next[1] != colors[1])
+							break;
 						stop++;
-					Rectangle bounds = new Rectangle((run - start) * charWidth, y, (stop - run) * charWidth, Font.Height);
+					}
+					Rectangle bounds = new Rectangle((run - start) * nCharWidth, y, (stop - run) * nCharWidth, Font.Height);
 					if (colors[1] != BackColor)
 						using (SolidBrush brush = new SolidBrush(colors[1]))
 							e.Graphics.FillRectangle(brush, bounds);
