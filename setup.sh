@@ -20,7 +20,11 @@ if [ ! -f $certificates/server.crt ]; then
 	update-ca-certificates >/dev/null 2>&1
 	cd - >/dev/null
 fi
-pgrep -x cupsd >/dev/null || cupsd
-for try in $(seq 20); do lpstat -r >/dev/null 2>&1 && break; sleep 0.5; done
+# lpstat -r exits 0 either way: wait for its words, and start cupsd once no other one (say, one still ending) is left.
+for try in $(seq 40); do
+	LC_ALL=C lpstat -r 2>/dev/null | grep -qx "scheduler is running" && break
+	pgrep -x cupsd >/dev/null || cupsd
+	sleep 0.5
+done
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null
 lpadmin -d PDF
