@@ -16,12 +16,15 @@ passed=0 failed=0
 for dll in tests/CSharpTests/bin/Debug/net48/CSharpTests.dll tests/VBTests/bin/Debug/net48/VBTests.dll; do
 	[ -f "$dll" ] || continue
 	out=$(cd "$(dirname "$dll")" && mono "$runner" "$(basename "$dll")" -noshadow 2>&1)
+	status=$?
 	echo "$out"
 	summary=$(echo "$out" | grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" | tail -1)
 	if [ -z "$summary" ]; then failed=$((failed + 1)); continue; fi
 	read total errors fails skipped <<< "$(echo "$summary" | grep -o "[0-9]*" | tr '\n' ' ')"
 	passed=$((passed + total - errors - fails - skipped))
 	failed=$((failed + errors + fails))
+	# 1 means failed tests, counted above; above 1 the runner itself failed or crashed.
+	[ $status -gt 1 ] && failed=$((failed + 1))
 done
 echo "$passed passed, $failed failed"
 [ "$failed" -eq 0 ]

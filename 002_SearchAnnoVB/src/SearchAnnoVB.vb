@@ -78,9 +78,8 @@ Partial Public Class SearchAnnoVB
         Do
             nFindPos = InStr(nFirstPos, m_MainOIX.RawTextString, "the")
 
-            ' The block scan ends when InStr returns 0 or when a match starts exactly at
-            ' nFirstPos.
-            While Not ((nFindPos = 0) Or (nFindPos = nFirstPos))
+            ' The block scan ends when InStr returns 0.
+            While Not (nFindPos = 0)
 
                 ' Move old "start" past this "the"
                 nFirstPos = nFindPos + 3

@@ -67,8 +67,8 @@ namespace SearchAnnoCPP
 
 		#region Construction and Destruction
 		/// <summary>
-		/// If either initialization step throws, the finally block disposes the base form before
-		/// the exception leaves the constructor.
+		/// If either initialization step throws, the finally block disposes the form, marks block
+		/// included, before the exception leaves the constructor.
 		/// </summary>
 		public unsafe SearchAnnoCPPForm()
 		{
@@ -89,7 +89,7 @@ namespace SearchAnnoCPP
 			}
 			finally
 			{
-				if (!fOk) base.Dispose(true);
+				if (!fOk) Dispose(true);
 			}
 		}
 
@@ -102,6 +102,7 @@ namespace SearchAnnoCPP
 			int* pMarks = nListMarks;
 			if (pMarks != null)
 				Module1.delete(pMarks);
+			nListMarks = null;
 
 			if( components != null )
 				components.Dispose();

@@ -1,6 +1,7 @@
 using System;
 using System.Collections.Generic;
 using System.Data.SQLite;
+using System.Diagnostics;
 using System.Drawing;
 using System.IO;
 using System.Linq;
@@ -79,6 +80,18 @@ namespace CSharpTests
 		}
 
 		/// <summary>
+		/// How many handles this process holds on the database file.
+		/// </summary>
+		private static int OpenFiles()
+		{
+			Process find = Process.Start(new ProcessStartInfo("find", "/proc/" + Process.GetCurrentProcess().Id + "/fd -lname *cs_bdbsunat_1.dll")
+				{ UseShellExecute = false, RedirectStandardOutput = true });
+			string output = find.StandardOutput.ReadToEnd();
+			find.WaitForExit();
+			return output.Split(new[] { '\n' }, StringSplitOptions.RemoveEmptyEntries).Length;
+		}
+
+		/// <summary>
 		/// A mailbox list as the site gives it: a JSON array of messages keyed by the bandeja columns.
 		/// </summary>
 		private static string Mailbox(IEnumerable<int> codes, string state)
@@ -98,9 +111,14 @@ namespace CSharpTests
 			LogIn(first, "20123456789", "USUARIO1", "clave1");
 
 			BSUNAT second = Started("20123456789");
-			Assert.Equal(new[] { "1", "20123456789", "USUARIO1", "clave1" }, Query("SELECT * FROM contribuyente").Single());
+			Assert.Equal(new[] { "1", "20123456789", "USUARIO1" }, Query("SELECT id, ruc, usuario FROM contribuyente").Single());
+			Assert.DoesNotContain("clave1", Query("SELECT clave FROM contribuyente").Single()[0]);
 			Assert.Equal("USUARIO1", Field<TextBox>(second, "txtUsuario").Text);
 			Assert.Equal("clave1", Field<TextBox>(second, "txtClave").Text);
+
+			// A password saved in plain text before still reads.
+			Query("UPDATE contribuyente SET clave = 'clave0'");
+			Assert.Equal("clave0", Field<TextBox>(Started("20123456789"), "txtClave").Text);
 		}
 
 		[Fact]
@@ -159,7 +177,12 @@ namespace CSharpTests
 			LogIn(form, "20123456789", "USUARIO1", "clave1");
 			string list = Mailbox(Enumerable.Range(1001, 30), "1");
 			Call(form, "cs_pxLeerBandeja", list);
+			GC.Collect();
+			GC.WaitForPendingFinalizers();
+			int files = OpenFiles();
 			Call(form, "cs_pxLeerBandeja", list);
+			// Checking the 30 codes again for duplicates leaves no database file open.
+			Assert.Equal(files, OpenFiles());
 			Assert.Equal("30", Query("SELECT COUNT(*) FROM bandeja WHERE contribuyente_ruc = '20123456789'").Single()[0]);
 			Assert.Equal("Aviso 1030 de l'Intendencia", Query("SELECT desAsunto FROM bandeja WHERE codMensaje = '1030'").Single()[0]);
 			DataGridView grid = Field<DataGridView>(form, "dgvMensajeria");
@@ -186,6 +209,8 @@ namespace CSharpTests
 				Assert.Equal(Math.Min(read, 3), mails());
 			}
 			Assert.Equal(3, Query("SELECT * FROM tbNotificacion WHERE codigoMensaje = '2002'").Count);
+			object notifications = Activator.CreateInstance(typeof(BSUNAT).Assembly.GetType("BSUNAT_V1.clsNotificación"));
+			Assert.Equal(new object[] { 3, 3 }, new[] { Call(notifications, "conteoDeRevision", "2002"), Call(notifications, "conteoDeRevision", "2002") });
 			Assert.Empty(Query("SELECT * FROM tbNotificacion WHERE codigoMensaje = '2001'"));
 			Assert.Contains("Aviso 2002 de l'Intendencia", File.ReadAllText(log));
 			NotifyIcon balloon = Field<NotifyIcon>(form, "ntMensajeEmergente");
@@ -205,6 +230,9 @@ namespace CSharpTests
 		public void ADetailPageFillsTheMessage()
 		{
 			BSUNAT form = Started("");
+			// A double click on the header of the empty grid opens nothing.
+			Call(form, "dgvMensajeria_CellDoubleClick", Field<DataGridView>(form, "dgvMensajeria"), new DataGridViewCellEventArgs(1, -1));
+			Assert.False(Field<bool>(form, "Mostrar_Formulario_Detalle_Mensaje"));
 			LogIn(form, "20123456789", "USUARIO1", "clave1");
 			Call(form, "cs_pxLeerBandeja", Mailbox(new[] { 3001 }, "1"));
 			DataGridView grid = Field<DataGridView>(form, "dgvMensajeria");

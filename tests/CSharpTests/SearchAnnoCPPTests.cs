@@ -25,6 +25,9 @@ namespace CSharpTests
 				// Each style's menu finds annotations by that style's mark (3, 5 or 9 << 23).
 				for (int style = 1; style <= 3; style++)
 					Assert.Equal(Every(expected, style), Walk(form, Styles[style - 1][0], Styles[style - 1][1]));
+				// Closed, the form is disposed once more when the using block ends: the marks block is freed only once.
+				form.Show();
+				form.Close();
 			}
 		}
 

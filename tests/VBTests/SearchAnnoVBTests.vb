@@ -36,6 +36,17 @@ Public Class SearchAnnoVBTests
     End Sub
 
     <Fact>
+    Public Sub OpenHighlightsATheThatBeginsTheTextOrFollowsAnother()
+        Dim document As String = Path.Combine(Path.GetTempPath(), "searchannovb-" & Guid.NewGuid().ToString() & ".txt")
+        File.WriteAllText(document, "the cat sat on thethe mat")
+        Using form As Form = StartedForm()
+            ChooseFile(Sub() Click(form, "OpenToolStripMenuItem"), document)
+            Assert.Equal(New List(Of Integer) From {0, 15, 18}, Walk(form, "FirstItemToolStripMenuItem", "NextItemtoolStripMenuItem"))
+        End Using
+        File.Delete(document)
+    End Sub
+
+    <Fact>
     Public Sub NextMenuAndNextItemGoToTheNextAnnotation()
         Using form As Form = StartedForm()
             Dim expected As List(Of Integer) = LowerCaseMatches()

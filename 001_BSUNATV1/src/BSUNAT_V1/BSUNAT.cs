@@ -33,6 +33,8 @@ namespace BSUNAT_V1
 
         private void dgvMensajeria_CellDoubleClick(object sender, DataGridViewCellEventArgs e)
         {
+            if (dgvMensajeria.CurrentRow == null)
+                return;
             // Column 1 is the Código column, and its value replaces JJJ in the template, so
             // reordering the grid columns changes which value is sent.
             string cs_prURL = "https://ww1.sunat.gob.pe/ol-ti-itvisornoti/visor/obtenerDetalleNotiMen?codigoMensaje=JJJ&tipoMsj=1&_=1463919982919".Replace("JJJ", dgvMensajeria.CurrentRow.Cells[1].Value.ToString());
@@ -235,11 +237,11 @@ namespace BSUNAT_V1
 
         private void EnvioCorreoElectronico(string DEDestinatario, string AsuntoMensaje, string Mensaje)
         {
+            MailMessage miCorreoElectronico = new MailMessage();
+            SmtpClient Servidor = new SmtpClient(ECliente);
             try
             {
                 string casuarina = "";
-                MailMessage miCorreoElectronico = new MailMessage();
-                SmtpClient Servidor = new SmtpClient(ECliente);
 
                 miCorreoElectronico.From = new MailAddress(REmail, ENombre, Encoding.UTF8);
                 miCorreoElectronico.Subject = AsuntoMensaje;
@@ -263,8 +265,12 @@ namespace BSUNAT_V1
             catch (Exception ex)
             {
                 string mensaje = ex.ToString();
-                // Every failure, whatever its cause, shows this same text.
-                MessageBox.Show("No se pudo enviar el correo, Se alcanzo el Limte Permitido");
+                MessageBox.Show("No se pudo enviar el correo: " + ex.Message);
+            }
+            finally
+            {
+                miCorreoElectronico.Dispose();
+                Servidor.Dispose();
             }
         }
         private void btnRegistroCorreo_Click(object sender, EventArgs e)

@@ -73,11 +73,14 @@ namespace BSUNAT_V1
                 cmd_val.Parameters.AddWithValue("@direccion", cs_prCorreoRemitente);
                 cmd_val.Parameters.AddWithValue("@id", id);
                 SQLiteDataReader dr_val = cmd_val.ExecuteReader();
+                dr_val.Close();
+                cmd_val.Dispose();
                 cls_Conexion.Close();
                 cls_Conexion.Dispose();
             }
-            catch (Exception)
+            catch (Exception Ex)
             {
+                MessageBox.Show(Ex.ToString());
             }
         }
         internal static clsDireccionElectronica cs_pxObtenerCorreoElectronico(string id)
@@ -99,6 +102,8 @@ namespace BSUNAT_V1
                         ls_Datos.Add(dr_val[i].ToString().Trim());
                     }
                 }
+                dr_val.Close();
+                cmd_val.Dispose();
                 cls_Conexion_local.Close();
                 cls_Conexion_local.Dispose();
                 cls_Entidad.cs_prID = ls_Datos[0];
@@ -134,8 +139,9 @@ namespace BSUNAT_V1
                 cls_Conexion_local.Close();
                 cls_Conexion_local.Dispose();
             }
-            catch (Exception)
+            catch (Exception Ex)
             {
+                MessageBox.Show(Ex.ToString());
             }
             return ls_Datos;
         }
@@ -149,11 +155,14 @@ namespace BSUNAT_V1
                 SQLiteCommand cmd_val = new SQLiteCommand(query, cls_Conexion);
                 cmd_val.Parameters.AddWithValue("@id", id);
                 SQLiteDataReader dr_val = cmd_val.ExecuteReader();
+                dr_val.Close();
+                cmd_val.Dispose();
                 cls_Conexion.Close();
                 cls_Conexion.Dispose();
             }
-            catch (Exception)
+            catch (Exception Ex)
             {
+                MessageBox.Show(Ex.ToString());
             }
         }
         #endregion

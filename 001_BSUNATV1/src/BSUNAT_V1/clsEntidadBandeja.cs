@@ -29,6 +29,10 @@ namespace BSUNAT_V1
                         ls_Datos.Add(dr_val[i].ToString().Trim());
                     }
                 }
+                dr_val.Close();
+                cmd_val.Dispose();
+                cls_Conexion_local.Close();
+                cls_Conexion_local.Dispose();
                 if (ls_Datos.Count > 0)
                 {
                     if (ls_Datos[3].Trim() == codigo.Trim())
@@ -65,7 +69,10 @@ namespace BSUNAT_V1
                     }
                     ls_Datos.Add(lsDatosFila);
                 }
+                dr_val.Close();
+                cmd_val.Dispose();
                 cls_Conexion_local.Close();
+                cls_Conexion_local.Dispose();
                 return ls_Datos;
             }
             catch (Exception)

@@ -1,6 +1,8 @@
 using System;
 using System.Collections.Generic;
 using System.Data.SQLite;
+using System.Security.Cryptography;
+using System.Text;
 using System.Windows.Forms;
 
 namespace BSUNAT_V1
@@ -39,13 +41,17 @@ namespace BSUNAT_V1
                 SQLiteCommand cmd_val = new SQLiteCommand(query, cls_Conexion);
                 cmd_val.Parameters.AddWithValue("@ruc", cs_prRUC);
                 cmd_val.Parameters.AddWithValue("@usuario", cs_prUSUARIO);
-                cmd_val.Parameters.AddWithValue("@clave", cs_prCLAVE);
+                // The site needs the password itself: it is kept encrypted for this user (DPAPI), not hashed.
+                cmd_val.Parameters.AddWithValue("@clave", Convert.ToBase64String(ProtectedData.Protect(Encoding.UTF8.GetBytes(cs_prCLAVE), null, DataProtectionScope.CurrentUser)));
                 SQLiteDataReader dr_val = cmd_val.ExecuteReader();
+                dr_val.Close();
+                cmd_val.Dispose();
                 cls_Conexion.Close();
                 cls_Conexion.Dispose();
             }
-            catch (Exception)
+            catch (Exception Ex)
             {
+                MessageBox.Show(Ex.ToString());
             }
         }
         internal void cs_pxObtenerContribuyente()
@@ -69,7 +75,15 @@ namespace BSUNAT_V1
 
                 cs_prRUC = ls_Datos[1];
                 cs_prUSUARIO = ls_Datos[2];
-                cs_prCLAVE = ls_Datos[3];
+                try
+                {
+                    cs_prCLAVE = Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(ls_Datos[3]), null, DataProtectionScope.CurrentUser));
+                }
+                catch
+                {
+                    // A password saved before it was encrypted reads as it stands.
+                    cs_prCLAVE = ls_Datos[3];
+                }
             }
             catch 
             {

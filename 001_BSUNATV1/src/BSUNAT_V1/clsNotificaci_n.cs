@@ -19,10 +19,13 @@ namespace BSUNAT_V1
                 SQLiteCommand cmd_val = new SQLiteCommand(cs_sqlCualquierCosa, cls_Conexion);
                 cmd_val.Parameters.AddWithValue("@codigo", CodigoMensaje);
                 SQLiteDataReader dr_val = cmd_val.ExecuteReader();
+                contador_numero_de_veces_revisión_de_Notificaciones = 0;
                 while (dr_val.Read())
                 {
                     contador_numero_de_veces_revisión_de_Notificaciones++;
                 }
+                dr_val.Close();
+                cmd_val.Dispose();
                 cls_Conexion.Close();
                 cls_Conexion.Dispose();
                 return contador_numero_de_veces_revisión_de_Notificaciones;
@@ -42,10 +45,13 @@ namespace BSUNAT_V1
                 cls_Conexion.Open();
                 SQLiteCommand cmd_val = new SQLiteCommand(cs_sqlCualquierCosa, cls_Conexion);
                 SQLiteDataReader dr_val = cmd_val.ExecuteReader();
+                contador_numero_de_veces_revisión_de_Notificaciones = 0;
                 while (dr_val.Read())
                 {
                     contador_numero_de_veces_revisión_de_Notificaciones++;
                 }
+                dr_val.Close();
+                cmd_val.Dispose();
                 cls_Conexion.Close();
                 cls_Conexion.Dispose();
                 return contador_numero_de_veces_revisión_de_Notificaciones;
