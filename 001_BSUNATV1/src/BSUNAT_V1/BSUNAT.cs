@@ -241,15 +241,15 @@ namespace BSUNAT_V1
             SmtpClient Servidor = new SmtpClient(ECliente);
             try
             {
-                string casuarina = "";
+                string cuerpo = "";
 
                 miCorreoElectronico.From = new MailAddress(REmail, ENombre, Encoding.UTF8);
                 miCorreoElectronico.Subject = AsuntoMensaje;
-                casuarina = casuarina + "<h1>Estimado cliente usted tiene un mensaje nuevo de SUNAT: </h1><br>";
+                cuerpo = cuerpo + "<h1>Estimado cliente usted tiene un mensaje nuevo de SUNAT: </h1><br>";
                 // Mensaje goes into the HTML body as it is.
-                casuarina = casuarina + Mensaje + "<br><br>";
-                casuarina = casuarina + "<h3>Servicio de Alerta Contribuyente - IXSABEX </h3><br>";
-                miCorreoElectronico.Body = casuarina;
+                cuerpo = cuerpo + Mensaje + "<br><br>";
+                cuerpo = cuerpo + "<h3>Servicio de Alerta Contribuyente - IXSABEX </h3><br>";
+                miCorreoElectronico.Body = cuerpo;
                 miCorreoElectronico.BodyEncoding = Encoding.UTF8;
                 miCorreoElectronico.IsBodyHtml = true;
                 // A malformed address throws here and is reported by the same catch.

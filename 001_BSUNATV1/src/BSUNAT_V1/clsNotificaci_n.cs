@@ -14,9 +14,9 @@ namespace BSUNAT_V1
             try
             {
                 SQLiteConnection cls_Conexion = new clsBase().cs_cmConexion;
-                string cs_sqlCualquierCosa = "SELECT * from tbNotificacion WHERE codigoMensaje = @codigo";
+                string consulta_val = "SELECT * from tbNotificacion WHERE codigoMensaje = @codigo";
                 cls_Conexion.Open();
-                SQLiteCommand cmd_val = new SQLiteCommand(cs_sqlCualquierCosa, cls_Conexion);
+                SQLiteCommand cmd_val = new SQLiteCommand(consulta_val, cls_Conexion);
                 cmd_val.Parameters.AddWithValue("@codigo", CodigoMensaje);
                 SQLiteDataReader dr_val = cmd_val.ExecuteReader();
                 contador_numero_de_veces_revisión_de_Notificaciones = 0;
@@ -41,9 +41,9 @@ namespace BSUNAT_V1
             try
             {
                 SQLiteConnection cls_Conexion = new clsBase().cs_cmConexion;
-                string cs_sqlCualquierCosa = "SELECT * from tbNotificacion";
+                string consulta_val = "SELECT * from tbNotificacion";
                 cls_Conexion.Open();
-                SQLiteCommand cmd_val = new SQLiteCommand(cs_sqlCualquierCosa, cls_Conexion);
+                SQLiteCommand cmd_val = new SQLiteCommand(consulta_val, cls_Conexion);
                 SQLiteDataReader dr_val = cmd_val.ExecuteReader();
                 contador_numero_de_veces_revisión_de_Notificaciones = 0;
                 while (dr_val.Read())
