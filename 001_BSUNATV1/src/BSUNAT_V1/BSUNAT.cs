@@ -23,9 +23,8 @@ namespace BSUNAT_V1
                     using (client.OpenRead("http://www.google.com"))
                         return true;
                 }
-                catch (Exception ex)
+                catch (Exception)
                 {
-                    string mensaje = ex.ToString();
                     return false;
                 }
             }
@@ -264,7 +263,6 @@ namespace BSUNAT_V1
             }
             catch (Exception ex)
             {
-                string mensaje = ex.ToString();
                 MessageBox.Show("No se pudo enviar el correo: " + ex.Message);
             }
             finally
