@@ -11,7 +11,7 @@ namespace BSUNAT_V1
 	{
 		public clsBase()
 		{
-			this.cs_cmConexion = new SQLiteConnection("Data Source=C:\\ProgramData\\IXSABEX\\sfrig\\cs_bdbsunat_1.dll;Version=3;");
+			this.cs_cmConexion = new SQLiteConnection("Data Source=" + cs_cmBaseDatos + ";Version=3;");
 			// The folder must exist before CreateFile, which does not create missing directories.
 			if (!Directory.Exists(this.folderName))
 			{
@@ -19,12 +19,12 @@ namespace BSUNAT_V1
 			}
 			// Schema and seed row are written only when the file is absent, so an existing file is
 			// never altered or upgraded here.
-			if (!File.Exists("C:\\ProgramData\\IXSABEX\\sfrig\\cs_bdbsunat_1.dll"))
+			if (!File.Exists(cs_cmBaseDatos))
 			{
 				// CreateFile makes an empty database; tables are added through a separate
 				// connection, leaving cs_cmConexion unopened.
-				SQLiteConnection.CreateFile("C:\\ProgramData\\IXSABEX\\sfrig\\cs_bdbsunat_1.dll");
-				SQLiteConnection sqliteConnection = new SQLiteConnection("Data Source=C:\\ProgramData\\IXSABEX\\sfrig\\cs_bdbsunat_1.dll;Version=3;");
+				SQLiteConnection.CreateFile(cs_cmBaseDatos);
+				SQLiteConnection sqliteConnection = new SQLiteConnection("Data Source=" + cs_cmBaseDatos + ";Version=3;");
 				sqliteConnection.Open();
 				new SQLiteCommand("create table tbNotificacion (id VARCHAR(50), codigoMensaje VARCHAR(50), conteo VARCHAR(50))", sqliteConnection).ExecuteNonQuery();
 				new SQLiteCommand("create table tbCorreoElectronico (id VARCHAR(50), nombrePersona VARCHAR(50), direccionElectronica VARCHAR(100))", sqliteConnection).ExecuteNonQuery();
