@@ -297,8 +297,7 @@ namespace SearchAnnoCPP
 			// firstitemToolStripMenuItem
 			// 
 			this.firstitemToolStripMenuItem.Name = "firstitemToolStripMenuItem";
-			this.firstitemToolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)(((System.Windows.Forms.Keys.ShiftKey | System.Windows.Forms.Keys.LButton) 
-						| System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.Space)));
+			this.firstitemToolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.D1)));
 			this.firstitemToolStripMenuItem.Size = new System.Drawing.Size(145, 22);
 			this.firstitemToolStripMenuItem.Text = "Item";
 			this.firstitemToolStripMenuItem.Click += new System.EventHandler(this.OnFirstItem);
@@ -338,8 +337,7 @@ namespace SearchAnnoCPP
 			// NextitemtoolStripMenuItem
 			// 
 			this.NextitemtoolStripMenuItem.Name = "NextitemtoolStripMenuItem";
-			this.NextitemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)(((System.Windows.Forms.Keys.ShiftKey | System.Windows.Forms.Keys.RButton) 
-						| System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.Space)));
+			this.NextitemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.D2)));
 			this.NextitemtoolStripMenuItem.Size = new System.Drawing.Size(145, 22);
 			this.NextitemtoolStripMenuItem.Text = "Item";
 			this.NextitemtoolStripMenuItem.Click += new System.EventHandler(this.OnNextItem);
@@ -379,9 +377,7 @@ namespace SearchAnnoCPP
 			// PrevItemtoolStripMenuItem
 			// 
 			this.PrevItemtoolStripMenuItem.Name = "PrevItemtoolStripMenuItem";
-			this.PrevItemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((((System.Windows.Forms.Keys.ShiftKey | System.Windows.Forms.Keys.LButton) 
-						| System.Windows.Forms.Keys.RButton) 
-						| System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.Space)));
+			this.PrevItemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.D3)));
 			this.PrevItemtoolStripMenuItem.Size = new System.Drawing.Size(145, 22);
 			this.PrevItemtoolStripMenuItem.Text = "Item";
 			this.PrevItemtoolStripMenuItem.Click += new System.EventHandler(this.OnPrevItem);
@@ -421,8 +417,7 @@ namespace SearchAnnoCPP
 			// LastItemtoolStripMenuItem
 			// 
 			this.LastItemtoolStripMenuItem.Name = "LastItemtoolStripMenuItem";
-			this.LastItemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)(((System.Windows.Forms.Keys.ShiftKey | System.Windows.Forms.Keys.MButton) 
-						| System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.Space)));
+			this.LastItemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.D4)));
 			this.LastItemtoolStripMenuItem.Size = new System.Drawing.Size(145, 22);
 			this.LastItemtoolStripMenuItem.Text = "Item";
 			this.LastItemtoolStripMenuItem.Click += new System.EventHandler(this.OnLastItem);

@@ -265,9 +265,7 @@ namespace SearchAnnoCS
 			// firstitemToolStripMenuItem
 			// 
 			this.firstitemToolStripMenuItem.Name = "firstitemToolStripMenuItem";
-			this.firstitemToolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((((System.Windows.Forms.Keys.LButton | System.Windows.Forms.Keys.ShiftKey)
-						| System.Windows.Forms.Keys.Space)
-						| System.Windows.Forms.Keys.Alt)));
+			this.firstitemToolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.D1)));
 			this.firstitemToolStripMenuItem.Size = new System.Drawing.Size(152, 22);
 			this.firstitemToolStripMenuItem.Text = "Item";
 			this.firstitemToolStripMenuItem.Click += new System.EventHandler(this.OnFirstItem);
@@ -307,9 +305,7 @@ namespace SearchAnnoCS
 			// NextitemtoolStripMenuItem
 			// 
 			this.NextitemtoolStripMenuItem.Name = "NextitemtoolStripMenuItem";
-			this.NextitemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((((System.Windows.Forms.Keys.RButton | System.Windows.Forms.Keys.ShiftKey)
-						| System.Windows.Forms.Keys.Space)
-						| System.Windows.Forms.Keys.Alt)));
+			this.NextitemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.D2)));
 			this.NextitemtoolStripMenuItem.Size = new System.Drawing.Size(152, 22);
 			this.NextitemtoolStripMenuItem.Text = "Item";
 			this.NextitemtoolStripMenuItem.Click += new System.EventHandler(this.OnNextItem);
@@ -349,9 +345,7 @@ namespace SearchAnnoCS
 			// PrevItemtoolStripMenuItem
 			// 
 			this.PrevItemtoolStripMenuItem.Name = "PrevItemtoolStripMenuItem";
-			this.PrevItemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((((System.Windows.Forms.Keys.LButton | System.Windows.Forms.Keys.RButton | System.Windows.Forms.Keys.ShiftKey) 
-						| System.Windows.Forms.Keys.Space)
-						| System.Windows.Forms.Keys.Alt)));
+			this.PrevItemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.D3)));
 			this.PrevItemtoolStripMenuItem.Size = new System.Drawing.Size(152, 22);
 			this.PrevItemtoolStripMenuItem.Text = "Item";
 			this.PrevItemtoolStripMenuItem.Click += new System.EventHandler(this.OnPrevItem);
@@ -391,9 +385,7 @@ namespace SearchAnnoCS
 			// LastItemtoolStripMenuItem
 			// 
 			this.LastItemtoolStripMenuItem.Name = "LastItemtoolStripMenuItem";
-			this.LastItemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((((System.Windows.Forms.Keys.MButton | System.Windows.Forms.Keys.ShiftKey) 
-						| System.Windows.Forms.Keys.Space)
-						| System.Windows.Forms.Keys.Alt)));
+			this.LastItemtoolStripMenuItem.ShortcutKeys = ((System.Windows.Forms.Keys)((System.Windows.Forms.Keys.Alt | System.Windows.Forms.Keys.D4)));
 			this.LastItemtoolStripMenuItem.Size = new System.Drawing.Size(152, 22);
 			this.LastItemtoolStripMenuItem.Text = "Item";
 			this.LastItemtoolStripMenuItem.Click += new System.EventHandler(this.OnLastItem);
