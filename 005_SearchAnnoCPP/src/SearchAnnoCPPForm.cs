@@ -99,9 +99,8 @@ namespace SearchAnnoCPP
 		/// </summary>
 		private unsafe void CleanUp()
 		{
-			int* pMarks = nListMarks;
-			if (pMarks != null)
-				Module1.delete(pMarks);
+			if (nListMarks != null)
+				Module1.delete(nListMarks);
 			nListMarks = null;
 
 			if( components != null )
@@ -502,17 +501,17 @@ namespace SearchAnnoCPP
             // Initialize Marks
             nListMarks = (int*)Module1.@new(12U);
 
-            *((int*)nListMarks) = 3 << 23;
-            *((int*)nListMarks + 1) = 5 << 23;
-            *((int*)nListMarks + 2) = 9 << 23;
+            *nListMarks = 3 << 23;
+            *(nListMarks + 1) = 5 << 23;
+            *(nListMarks + 2) = 9 << 23;
 
             // Load Styles used for highlights
 
-            m_MainOIX.HiliteStyle (1, 3, (uint)0x00FFFF, (uint)0xFF0000, 0);
+            m_MainOIX.HiliteStyle (1, 3, 0x00FFFF, 0xFF0000, 0);
             // Colours are read as 0x00BBGGRR, matching the menu labels. Style 1 above is 0x00FFFF
             // yellow on 0xFF0000 blue, and this one is black on green.
-            m_MainOIX.HiliteStyle (2, 3, (uint)0x000000, (uint)0x00FF00, 0);
-            m_MainOIX.HiliteStyle (3, 3, (uint)0xFFFFFF, (uint)0x808080, 0);
+            m_MainOIX.HiliteStyle (2, 3, 0x000000, 0x00FF00, 0);
+            m_MainOIX.HiliteStyle (3, 3, 0xFFFFFF, 0x808080, 0);
 
             // Open File
             OpenAFile(true);
@@ -608,9 +607,9 @@ namespace SearchAnnoCPP
                         // Position in DOM
                         m_MainOIX.SetActualCount(EndPosition, nAfterToken + nMatchLen + nRawTextOffset);
 
-                        // This is nCount modulo 3, so styles rotate 0, 1, 2. For example, nCount 7
-                        // gives 7 - 2 * 3 = 1, which is mark 5 << 23 and style id 2.
-                        int nStyleIndex = nCount - (int)(nCount / 3) * 3;
+                        // Styles rotate 0, 1, 2. For example, nCount 7 gives 1, which is mark
+                        // 5 << 23 and style id 2.
+                        int nStyleIndex = nCount % 3;
                         // The value token is the style's mark ORed with the running count. For
                         // example, the eighth match (nCount 7) gets 5 << 23 | 7. The count must
                         // stay below 1 << 23 or it runs into the mark bits. It keeps growing
