@@ -3,6 +3,7 @@ using System;
 using System.Drawing;
 using System.Windows.Forms;
 using System.ComponentModel;
+using System.Runtime.InteropServices;
 
 using OUTSIDEXLib;
 using OITUtilities;
@@ -100,7 +101,7 @@ namespace SearchAnnoCPP
 		private unsafe void CleanUp()
 		{
 			if (nListMarks != null)
-				Module1.delete(nListMarks);
+				Marshal.FreeHGlobal((IntPtr)nListMarks);
 			nListMarks = null;
 
 			if( components != null )
@@ -499,7 +500,7 @@ namespace SearchAnnoCPP
             strSampleFile = MiscUtils.GetAnnotateFilename();
 
             // Initialize Marks
-            nListMarks = (int*)Module1.@new(12U);
+            nListMarks = (int*)Marshal.AllocHGlobal(12).ToPointer();
 
             *nListMarks = 3 << 23;
             *(nListMarks + 1) = 5 << 23;
