@@ -109,7 +109,7 @@ Partial Public Class SimpleVB
                 ' Only the object passed last is handed back to the event handlers as varData. If
                 ' ViewFile throws, nResult stays 0, so the caller treats the open as failed and
                 ' resets the title.
-                nResult = m_MainOIX.ViewFile(False, "", CLng(&H0000000D), 0, 0, 0, 0, myRedirectedIO)
+                nResult = m_MainOIX.ViewFile(False, "", IOTYPE_REDIRECT, 0, 0, 0, 0, myRedirectedIO)
             Catch ex As Exception
                 MsgBox("Trapped exception from ViewFile" + vbCrLf + ex.Message)
             End Try
